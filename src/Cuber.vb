@@ -22,6 +22,8 @@ Public Class Cuber
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Dim SearchThread As Thread = New Thread(AddressOf Search)
+        ' Ends with the window, as its updates can't reach a closed window.
+        SearchThread.IsBackground = True
         SearchThread.Start()
     End Sub
 
@@ -29,29 +31,35 @@ Public Class Cuber
         solution = New Path()
         ' Covers every value from 0 to 2^25 - 1, that is 33,554,432 candidates.
         For i As Integer = 0 To 33554431
-            txtTried.Text = i
-            ' One step per 1000 candidates matches the progress bar maximum of 33554 set in the
-            ' designer.
-            If i Mod 1000 = 0 Then
-                pgbSpace.PerformStep()
-            End If
+            Dim tried As Integer = i
+            ' The controls belong to the window's thread, so every update to them runs there.
+            Me.Invoke(New MethodInvoker(Sub()
+                txtTried.Text = tried
+                ' One step per 1000 candidates matches the progress bar maximum of 33554 set in the
+                ' designer.
+                If tried Mod 1000 = 0 Then
+                    pgbSpace.PerformStep()
+                End If
+            End Sub))
             Dim sol As Integer = CheckASnake(i)
-            If sol = 1 Then
-                regSolved = regSolved + 1
-                txtRegSolvedCount.Text = regSolved
-                ' The / operator divides as Double, so an odd regular count shows a half, e.g. 7
-                ' gives 3.5.
-                txtUniqRegSolvedCount.Text = regSolved / 2
-                txtTotSolvedCount.Text = regSolved + palSolved
-                txtUniqTotSolvedCount.Text = (regSolved / 2) + palSolved
-            ElseIf sol = 2 Then
-                palSolved = palSolved + 1
-                txtPalSolvedCount.Text = palSolved
-                txtUniqPalSolvedCount.Text = palSolved
-                txtTotSolvedCount.Text = regSolved + palSolved
-                txtUniqTotSolvedCount.Text = (regSolved / 2) + palSolved
-            End If
-            Me.Update()
+            Me.Invoke(New MethodInvoker(Sub()
+                If sol = 1 Then
+                    regSolved = regSolved + 1
+                    txtRegSolvedCount.Text = regSolved
+                    ' The / operator divides as Double, so an odd regular count shows a half, e.g. 7
+                    ' gives 3.5.
+                    txtUniqRegSolvedCount.Text = regSolved / 2
+                    txtTotSolvedCount.Text = regSolved + palSolved
+                    txtUniqTotSolvedCount.Text = (regSolved / 2) + palSolved
+                ElseIf sol = 2 Then
+                    palSolved = palSolved + 1
+                    txtPalSolvedCount.Text = palSolved
+                    txtUniqPalSolvedCount.Text = palSolved
+                    txtTotSolvedCount.Text = regSolved + palSolved
+                    txtUniqTotSolvedCount.Text = (regSolved / 2) + palSolved
+                End If
+                Me.Update()
+            End Sub))
         Next
     End Sub
 
