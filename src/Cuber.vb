@@ -73,6 +73,7 @@ Public Class Cuber
                     ' The first of the eight starting positions that works decides the result, so
                     ' each number counts at most once.
                     If solution.InitPath(num) AndAlso solution.WalkPath(x, y, z, 0, 1) Then
+                        solution.OutputSnake()
                         If solution.IsPalindrome() Then
                             Return 2
                         Else
