@@ -22,8 +22,6 @@ Public Class Cuber
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Dim SearchThread As Thread = New Thread(AddressOf Search)
-        ' Ends with the window, as its updates can't reach a closed window.
-        SearchThread.IsBackground = True
         SearchThread.Start()
     End Sub
 
