@@ -30,7 +30,9 @@ Public Class Cuber
         ' Covers every value from 0 to 2^25 - 1, that is 33,554,432 candidates.
         For i As Integer = 0 To 33554431
             Dim tried As Integer = i
-            ' The controls belong to the window's thread, so every update to them runs there.
+            Dim sol As Integer = CheckASnake(i)
+            ' The controls belong to the window's thread, so every update to them runs there, in
+            ' one call per candidate.
             Me.Invoke(New MethodInvoker(Sub()
                 txtTried.Text = tried
                 ' One step per 1000 candidates matches the progress bar maximum of 33554 set in the
@@ -38,9 +40,6 @@ Public Class Cuber
                 If tried Mod 1000 = 0 Then
                     pgbSpace.PerformStep()
                 End If
-            End Sub))
-            Dim sol As Integer = CheckASnake(i)
-            Me.Invoke(New MethodInvoker(Sub()
                 If sol = 1 Then
                     regSolved = regSolved + 1
                     txtRegSolvedCount.Text = regSolved
