@@ -21,6 +21,11 @@ Public Class Cuber
     End Sub
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+        ' One search at a time, as a second would share the solution and the counts; each starts from zero.
+        btnSearch.Enabled = False
+        regSolved = 0
+        palSolved = 0
+        pgbSpace.Value = pgbSpace.Minimum
         Dim SearchThread As Thread = New Thread(AddressOf Search)
         SearchThread.Start()
     End Sub
@@ -58,6 +63,7 @@ Public Class Cuber
                 Me.Update()
             End Sub))
         Next
+        Me.Invoke(New MethodInvoker(Sub() btnSearch.Enabled = True))
     End Sub
 
     ''' <summary>
