@@ -75,7 +75,7 @@ Public Class Cuber
                 For z As Integer = 1 To 2
                     ' The first of the eight starting positions that works decides the result, so
                     ' each number counts at most once.
-                    If solution.InitPath(num) AndAlso solution.WalkPath(x, y, z, 0, 1) Then
+                    If solution.InitPath(num) AndAlso solution.WalkPath(x, y, z, Path.UPDIR, 1) Then
                         solution.OutputSnake()
                         If solution.IsPalindrome() Then
                             Return 2

@@ -7,7 +7,7 @@ Public Class PathTests
         For x As Integer = 1 To 2
             For y As Integer = 1 To 2
                 For z As Integer = 1 To 2
-                    If snake.InitPath(num) AndAlso snake.WalkPath(x, y, z, 0, 1) Then Return True
+                    If snake.InitPath(num) AndAlso snake.WalkPath(x, y, z, Path.UPDIR, 1) Then Return True
                 Next
             Next
         Next
