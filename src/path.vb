@@ -54,7 +54,7 @@ Public Class Path
     'this function appends to text file "cubablesnakes.txt"
     'an intuitive, viewable representation
     Sub OutputSnake()
-        FileOpen(2, "C:\" & "cubablesnakes.txt", OpenMode.Append)
+        FileOpen(2, "C:\cubablesnakes.txt", OpenMode.Append)
         Dim s As Integer
         ' E marks each end cube, giving 27 letters per line.
         Print(2, "E")
